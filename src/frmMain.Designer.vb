@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1725,4 +1741,135 @@ Partial Class frmMain
         Me.ResumeLayout(False)
 
     End Sub
+
+    Friend WithEvents MainBar As DevComponents.DotNetBar.Bar
+    Friend WithEvents FileMenuItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents OpenItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SaveItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SettingsItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents HelpItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents AboutItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ExitItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents StartCopyItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CancelItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents PauseItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ViewLogItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ClearLogItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LanguageItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ToolBar As DevComponents.DotNetBar.Bar
+    Friend WithEvents StatusLabelItem As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents BarManager As DevComponents.DotNetBar.DotNetBarManager
+    Friend WithEvents TopDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents BottomDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents LeftDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents RightDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DestinationBrowser As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ContentDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents ToolDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents FooterDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents HeaderDockSite As DevComponents.DotNetBar.DockSite
+    Friend WithEvents MainTabControl As DevComponents.DotNetBar.TabControl
+    Friend WithEvents MainTabPanel As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents SourcePanel As System.Windows.Forms.Panel
+    Friend WithEvents SourceGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents IncludeSubfoldersCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents OptionsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents OverwriteRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents VerifyCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents CompressCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents ScheduleGroup2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ScheduleLabel As System.Windows.Forms.Label
+    Friend WithEvents ScheduleEnabledCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents ThreadCountInput2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ShutdownAfterCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents DailyRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents WeeklyRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents IntervalInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents OnceRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ManualRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents LogEnabledCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents LogGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents StatusIconPicture As System.Windows.Forms.PictureBox
+    Friend WithEvents WarningIconPicture As System.Windows.Forms.PictureBox
+    Friend WithEvents SourceLabel As System.Windows.Forms.Label
+    Friend WithEvents SourcePathText As System.Windows.Forms.TextBox
+    Friend WithEvents DestinationLabel As System.Windows.Forms.Label
+    Friend WithEvents DestinationPathText As System.Windows.Forms.TextBox
+    Friend WithEvents OptionsTabItem As DevComponents.DotNetBar.TabItem
+    Friend WithEvents OptionsTabPanel As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents ContentPanel As System.Windows.Forms.Panel
+    Friend WithEvents IncludeSubfoldersCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents OverwriteCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents OptionsGroup2 As System.Windows.Forms.GroupBox
+    Friend WithEvents VerifyCopyCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PreserveDatesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PreserveAttributesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents CompressCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents EncryptCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipHiddenCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipSystemCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ShutdownAfterCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents NotifyCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ScheduleCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ScheduleGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents HelpLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents WebsiteLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents SourceRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents TargetRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents SourcePathTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SourceBrowseIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents TargetPathTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TargetBrowseIcon As System.Windows.Forms.PictureBox
+    Friend WithEvents GeneralTab As DevComponents.DotNetBar.TabItem
+    Friend WithEvents GeneralTabPanel As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents StatusPanel As System.Windows.Forms.Panel
+    Friend WithEvents OptionsTab As DevComponents.DotNetBar.TabItem
+    Friend WithEvents FilterGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents StartDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents EndDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents UseDateRangeCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LimitSizeCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SizeLimitLabel As System.Windows.Forms.Label
+    Friend WithEvents SizeLimitInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RetryFailedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents RetryCountLabel As System.Windows.Forms.Label
+    Friend WithEvents RetryCountInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BufferCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents BufferGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents ModifiedAfterPicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ModifiedBeforePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents BufferSizeLabel As System.Windows.Forms.Label
+    Friend WithEvents BufferSizeInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ThreadCountLabel As System.Windows.Forms.Label
+    Friend WithEvents ThreadCountInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ThrottleCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ChecksumCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LogCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ConfirmCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DelayInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DelayEnabledCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DelayLabel As System.Windows.Forms.Label
+    Friend WithEvents LogGroup2 As System.Windows.Forms.GroupBox
+    Friend WithEvents JobListBox As System.Windows.Forms.ListBox
+    Friend WithEvents StartButton As System.Windows.Forms.Button
+    Friend WithEvents ReportBugItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents TotalLabelItem As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents LimitSpeedItem As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents DeleteEmptyFilesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ExcludeDeleteButton As System.Windows.Forms.Button
+    Friend WithEvents IncludeEnabledCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents IncludeMaxSizeInput As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IncludeGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents IncludeListBox As System.Windows.Forms.ListBox
+    Friend WithEvents IncludeAddButton As System.Windows.Forms.Button
+    Friend WithEvents IncludeDeleteButton As System.Windows.Forms.Button
+    Friend WithEvents IncludeMaxSizeLabel As System.Windows.Forms.Label
+    Friend WithEvents CaseSensitiveCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PatternGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents PatternListBox As System.Windows.Forms.ListBox
+    Friend WithEvents PatternAddButton As System.Windows.Forms.Button
+    Friend WithEvents PatternDeleteButton As System.Windows.Forms.Button
+    Friend WithEvents ExcludeCaseSensitiveCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents RadFilesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents BalloonTip1 As DevComponents.DotNetBar.BalloonTip
 End Class

@@ -126,11 +126,11 @@ Partial Public Class frmSchemeManager
 
             ' Set cell texts
             If scheme.Cells.Count > 1 Then
-                scheme.Cells(1).Text = RegString(schemeName, "3")
+                scheme.Cells(1).Text = RegString(schemeName, "SourcePath")
             End If
 
             If scheme.Cells.Count > 2 Then
-                scheme.Cells(2).Text = RegString(schemeName, "4")
+                scheme.Cells(2).Text = RegString(schemeName, "DestPath1")
             End If
 
             If scheme.Cells.Count > 3 Then

@@ -1,0 +1,64 @@
+Public Class frmMain
+
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+    End Sub
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        AboutItem.Text = GetString(FN_SAVED_SCHEMES)
+        StartCopyItem.Text = GetString(FN_SAVED_SCHEMES_MENU)
+        RefreshSchemeListFromRegistry()
+    End Sub
+
+    ''' <summary>
+    ''' Lists one entry for each saved scheme in the AboutItem drop-down, before StartCopyItem,
+    ''' which stays last.
+    ''' </summary>
+    Friend Sub RefreshSchemeListFromRegistry()
+        AboutItem.SubItems.Clear()
+        For Each schemeName As String In ReadRegScheme()
+            Dim schemeItem As New DevComponents.DotNetBar.ButtonItem With {.Text = schemeName, .Tag = schemeName}
+            AddHandler schemeItem.Click, AddressOf SchemeItem_Click
+            AboutItem.SubItems.Add(schemeItem)
+        Next
+        AboutItem.SubItems.Add(StartCopyItem)
+    End Sub
+
+    Private Sub SchemeItem_Click(ByVal sender As Object, ByVal e As EventArgs)
+        StartSchemesFromNames(New List(Of String) From {CStr(CType(sender, DevComponents.DotNetBar.ButtonItem).Tag)})
+    End Sub
+
+    Private Sub StartCopyItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StartCopyItem.Click
+        Using schemeManager As New frmSchemeManager
+            schemeManager.ShowDialog(Me)
+        End Using
+    End Sub
+
+    ''' <summary>Starts the worker once for each scheme, with the quoted scheme name.</summary>
+    Friend Sub StartSchemesFromNames(ByVal schemeNames As List(Of String))
+        Try
+            For Each schemeName As String In schemeNames
+                Process.Start(Application.StartupPath & appDirTailBin, $"""{schemeName}""")
+            Next
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Hands the schemes to the task scheduler UI and waits for it to close.</summary>
+    Friend Sub AddSchemesToTaskScheduler(ByVal schemeNames As List(Of String))
+        Try
+            Dim worker As New Process
+            worker.StartInfo.FileName = Application.StartupPath & appDirTailBin
+            worker.StartInfo.Arguments = PublicEnum.EnumBootArg.UI_SchTask.ToString & " " & String.Join(" ", schemeNames.Select(Function(name) $"""{name}"""))
+            worker.Start()
+            worker.WaitForExit()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+End Class
