@@ -5,7 +5,7 @@ Module Module_Public
     ''' <summary>The key under HKEY_CURRENT_USER where window status and column widths are kept.</summary>
     Friend Const configKeyName As String = "Software\SuperCopy\Settings"
     ''' <summary>The worker program's path below Application.StartupPath.</summary>
-    Friend ReadOnly appDirTailBin As String = IO.Path.DirectorySeparatorChar & "SuperCopyWorker.exe"
+    Friend appDirTailBin As String = IO.Path.DirectorySeparatorChar & "SuperCopyWorker.exe"
     ''' <summary>What GetLogSummary gives for a scheme that writes no log; never a log path.</summary>
     Friend Const COMM_NONE As String = "None"
 
