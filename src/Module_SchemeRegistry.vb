@@ -15,12 +15,17 @@ Module Module_SchemeRegistry
 
     ''' <summary>A stored value of a scheme, or Nothing when the scheme or the value is missing.</summary>
     Friend Function ReadRegValue(schemeName As String, valueName As String) As Object
-        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(schemesKeyName & "\" & schemeName)
+        Using key As Microsoft.Win32.RegistryKey = OpenSchemeKey(schemeName)
             If key Is Nothing Then
                 Return Nothing
             End If
             Return key.GetValue(valueName)
         End Using
+    End Function
+
+    ''' <summary>The scheme's key, opened for reading, or Nothing when it is missing.</summary>
+    Private Function OpenSchemeKey(schemeName As String) As Microsoft.Win32.RegistryKey
+        Return Microsoft.Win32.Registry.CurrentUser.OpenSubKey(schemesKeyName & "\" & schemeName)
     End Function
 
     Friend Sub RemoveScheme(schemeName As String)
@@ -41,7 +46,7 @@ Module Module_SchemeRegistry
         details.AppendLine(GetCopyModeText(schemeName))
         details.AppendLine(LogAndShutdownText(schemeName))
         details.AppendLine()
-        Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(schemesKeyName & "\" & schemeName)
+        Using key As Microsoft.Win32.RegistryKey = OpenSchemeKey(schemeName)
             If key IsNot Nothing Then
                 For Each valueName As String In key.GetValueNames()
                     Dim hint As String = SchemeRegistryValueHint(valueName)

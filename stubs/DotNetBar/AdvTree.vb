@@ -43,9 +43,8 @@ Namespace DevComponents.AdvTree
         Public Function GetCellAt(location As Point) As Cell
             Dim hit As ListViewHitTestInfo = HitTest(location)
             If hit.Item Is Nothing OrElse hit.SubItem Is Nothing Then Return Nothing
-            Dim node As Node = DirectCast(hit.Item.Tag, Node)
-            Dim index As Integer = hit.Item.SubItems.IndexOf(hit.SubItem)
-            Return If(index < node.Cells.Count, node.Cells(index), Nothing)
+            ' A row has one sub-item for each cell of its node, in the same order.
+            Return DirectCast(hit.Item.Tag, Node).Cells(hit.Item.SubItems.IndexOf(hit.SubItem))
         End Function
 
         ''' <summary>Makes the rows at least this high, through the height of SmallImageList.</summary>
