@@ -41,7 +41,8 @@ Public Class frmMain
     Friend Sub StartSchemesFromNames(ByVal schemeNames As List(Of String))
         Try
             For Each schemeName As String In schemeNames
-                Process.Start(Application.StartupPath & appDirTailBin, $"""{schemeName}""")
+                Using Process.Start(Application.StartupPath & appDirTailBin, $"""{schemeName}""")
+                End Using
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -51,11 +52,12 @@ Public Class frmMain
     ''' <summary>Hands the schemes to the task scheduler UI and waits for it to close.</summary>
     Friend Sub AddSchemesToTaskScheduler(ByVal schemeNames As List(Of String))
         Try
-            Dim worker As New Process
-            worker.StartInfo.FileName = Application.StartupPath & appDirTailBin
-            worker.StartInfo.Arguments = PublicEnum.EnumBootArg.UI_SchTask.ToString & " " & String.Join(" ", schemeNames.Select(Function(name) $"""{name}"""))
-            worker.Start()
-            worker.WaitForExit()
+            Using worker As New Process
+                worker.StartInfo.FileName = Application.StartupPath & appDirTailBin
+                worker.StartInfo.Arguments = PublicEnum.EnumBootArg.UI_SchTask.ToString & " " & String.Join(" ", schemeNames.Select(Function(name) $"""{name}"""))
+                worker.Start()
+                worker.WaitForExit()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

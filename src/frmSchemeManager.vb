@@ -225,12 +225,13 @@ Partial Public Class frmSchemeManager
 
         ' Start Worker
         Try
-            Dim worker As New Process
-            worker.StartInfo.FileName = Application.StartupPath & appDirTailBin
-            worker.StartInfo.Arguments = PublicEnum.EnumBootArg.UI_SchTask.ToString
-            worker.Start()
-            ' The dialog stays blocked until the worker process exits.
-            worker.WaitForExit()
+            Using worker As New Process
+                worker.StartInfo.FileName = Application.StartupPath & appDirTailBin
+                worker.StartInfo.Arguments = PublicEnum.EnumBootArg.UI_SchTask.ToString
+                worker.Start()
+                ' The dialog stays blocked until the worker process exits.
+                worker.WaitForExit()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
