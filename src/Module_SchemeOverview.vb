@@ -71,12 +71,11 @@ Module Module_SchemeOverview
         Dim shutdownLabel As String = If(ShutdownCurrentSchemeDone(schemeName),
                                      GetString(SCH_BADGE_SHUTDOWN),
                                      GetString(FN_SHUTDOWN_OFF))
-        ' Chr(44) and Chr(32) form the ", " separator, so a log path C:\a.log with shutdown on
-        ' gives "C:\a.log, " plus the shutdown label. An empty log path still yields a leading ",
-        ' ".
+        ' A log path C:\a.log with shutdown on gives "C:\a.log, " plus the shutdown label. An empty
+        ' log path still yields a leading ", ".
         If logSummary = COMM_NONE Then
             Return shutdownLabel
         End If
-        Return $"{logSummary}{Chr(44)}{Chr(32)}{shutdownLabel}"
+        Return $"{logSummary}, {shutdownLabel}"
     End Function
 End Module

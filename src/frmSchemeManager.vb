@@ -18,7 +18,7 @@ Partial Public Class frmSchemeManager
 
     End Sub
 
-    Private Sub frmSchemeMangager_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmSchemeManager_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         Me.MultiLanguage()
         Me.SetControlProperty()
@@ -37,7 +37,7 @@ Partial Public Class frmSchemeManager
         If WMPCL.MultiLanguage.CurrentLanguage = WMPCL.MultiLanguage.LanguageType.English.ToString Then
             ' nop
         Else
-            WMPCL.MultiLanguage.ComponentUpdateLangText(Me, 654) ' Saved Schemes
+            WMPCL.MultiLanguage.ComponentUpdateLangText(Me, FN_SAVED_SCHEMES) ' Saved Schemes
             WMPCL.MultiLanguage.ComponentUpdateLangText(chItem, 6) 'Item()
             WMPCL.MultiLanguage.ComponentUpdateLangText(chSourceDir, 658) 'Source Directories()
             WMPCL.MultiLanguage.ComponentUpdateLangText(chDestinationDir, 659) 'Destination Directory()
@@ -79,7 +79,7 @@ Partial Public Class frmSchemeManager
 
     End Sub
 
-    Private Sub frmMain_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.LocationChanged, MyBase.SizeChanged
+    Private Sub frmSchemeManager_SizeChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.LocationChanged, MyBase.SizeChanged
         If isInitialized Then
             FormSetting.WriteWindowStatus(Me, configKeyName)
         End If
@@ -102,9 +102,7 @@ Partial Public Class frmSchemeManager
         EnsureDetailsLinkStyle()
 
         ' Read saved schemes
-        For Each item In ReadRegScheme()
-
-            Dim schemeName As String = Convert.ToString(item)
+        For Each schemeName As String In ReadRegScheme()
 
             ' Blank names are skipped, so every node in the list has a non-empty name.
             If String.IsNullOrWhiteSpace(schemeName) Then Continue For
@@ -198,7 +196,6 @@ Partial Public Class frmSchemeManager
                         End Try
                     End If
                 End If
-                node = Nothing
             Next
             atSavedSchemes.EndUpdate()
 
