@@ -3,7 +3,7 @@ Module Module_StringIds
     ' The ids of the texts in the language files (<language>.lng beside the program), as
     ' GetString and WMPCL.MultiLanguage take them.
 
-    ''' <summary>Saved Schemes: the AboutItem drop-down of the main window; also the Saved Schemes window's title.</summary>
+    ''' <summary>Saved Schemes: the SavedSchemesItem drop-down of the main window; also the Saved Schemes window's title.</summary>
     Friend Const FN_SAVED_SCHEMES As Integer = 654
     ''' <summary>Saved Schemes...: the drop-down entry that opens the Saved Schemes window.</summary>
     Friend Const FN_SAVED_SCHEMES_MENU As Integer = 3001

@@ -25,20 +25,20 @@ Partial Class frmMain
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
         Me.MainBar = New DevComponents.DotNetBar.Bar
-        Me.FileMenuItem = New DevComponents.DotNetBar.ButtonItem
-        Me.OpenItem = New DevComponents.DotNetBar.ButtonItem
-        Me.SaveItem = New DevComponents.DotNetBar.ButtonItem
-        Me.SettingsItem = New DevComponents.DotNetBar.ButtonItem
-        Me.HelpItem = New DevComponents.DotNetBar.ButtonItem
+        Me.AboutMenuItem = New DevComponents.DotNetBar.ButtonItem
+        Me.AboutSuperCopyItem = New DevComponents.DotNetBar.ButtonItem
+        Me.WebsiteItem = New DevComponents.DotNetBar.ButtonItem
+        Me.ProductForumItem = New DevComponents.DotNetBar.ButtonItem
+        Me.CheckForUpdatesItem = New DevComponents.DotNetBar.ButtonItem
         Me.ReportBugItem = New DevComponents.DotNetBar.ButtonItem
-        Me.AboutItem = New DevComponents.DotNetBar.ButtonItem
-        Me.ExitItem = New DevComponents.DotNetBar.ButtonItem
-        Me.StartCopyItem = New DevComponents.DotNetBar.ButtonItem
+        Me.SavedSchemesItem = New DevComponents.DotNetBar.ButtonItem
+        Me.SchemePlaceholderItem = New DevComponents.DotNetBar.ButtonItem
+        Me.SavedSchemesWindowItem = New DevComponents.DotNetBar.ButtonItem
         Me.CancelItem = New DevComponents.DotNetBar.ButtonItem
         Me.PauseItem = New DevComponents.DotNetBar.ButtonItem
         Me.ViewLogItem = New DevComponents.DotNetBar.ButtonItem
-        Me.ClearLogItem = New DevComponents.DotNetBar.ButtonItem
-        Me.LanguageItem = New DevComponents.DotNetBar.ButtonItem
+        Me.DonateItem = New DevComponents.DotNetBar.ButtonItem
+        Me.DeveloperForumItem = New DevComponents.DotNetBar.ButtonItem
         Me.ToolBar = New DevComponents.DotNetBar.Bar
         Me.StatusLabelItem = New DevComponents.DotNetBar.LabelItem
         Me.TotalLabelItem = New DevComponents.DotNetBar.LabelItem
@@ -192,7 +192,7 @@ Partial Class frmMain
         '
         Me.MainBar.Dock = System.Windows.Forms.DockStyle.Top
         Me.MainBar.Font = New System.Drawing.Font("Arial", 9.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.MainBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.FileMenuItem, Me.AboutItem, Me.CancelItem, Me.ClearLogItem, Me.LanguageItem})
+        Me.MainBar.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.AboutMenuItem, Me.SavedSchemesItem, Me.CancelItem, Me.DonateItem, Me.DeveloperForumItem})
         Me.MainBar.Location = New System.Drawing.Point(0, 0)
         Me.MainBar.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MainBar.Name = "MainBar"
@@ -202,62 +202,62 @@ Partial Class frmMain
         Me.MainBar.TabIndex = 25
         Me.MainBar.TabStop = False
         '
-        'FileMenuItem
+        'AboutMenuItem
         '
-        Me.FileMenuItem.AutoExpandOnClick = True
-        Me.FileMenuItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.FileMenuItem.Image = CType(resources.GetObject("btnAbout.Image"), System.Drawing.Image)
-        Me.FileMenuItem.ImageFixedSize = New System.Drawing.Size(24, 24)
-        Me.FileMenuItem.Name = "FileMenuItem"
-        Me.FileMenuItem.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.OpenItem, Me.SaveItem, Me.SettingsItem, Me.HelpItem, Me.ReportBugItem})
-        Me.FileMenuItem.Text = "&About"
+        Me.AboutMenuItem.AutoExpandOnClick = True
+        Me.AboutMenuItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.AboutMenuItem.Image = CType(resources.GetObject("btnAbout.Image"), System.Drawing.Image)
+        Me.AboutMenuItem.ImageFixedSize = New System.Drawing.Size(24, 24)
+        Me.AboutMenuItem.Name = "AboutMenuItem"
+        Me.AboutMenuItem.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.AboutSuperCopyItem, Me.WebsiteItem, Me.ProductForumItem, Me.CheckForUpdatesItem, Me.ReportBugItem})
+        Me.AboutMenuItem.Text = "&About"
         '
-        'OpenItem
+        'AboutSuperCopyItem
         '
-        Me.OpenItem.Name = "OpenItem"
-        Me.OpenItem.Text = "About &SuperCopy"
+        Me.AboutSuperCopyItem.Name = "AboutSuperCopyItem"
+        Me.AboutSuperCopyItem.Text = "About &SuperCopy"
         '
-        'SaveItem
+        'WebsiteItem
         '
-        Me.SaveItem.Name = "SaveItem"
-        Me.SaveItem.Text = "Go to SuperCopy website"
+        Me.WebsiteItem.Name = "WebsiteItem"
+        Me.WebsiteItem.Text = "Go to SuperCopy website"
         '
-        'SettingsItem
+        'ProductForumItem
         '
-        Me.SettingsItem.Name = "SettingsItem"
-        Me.SettingsItem.Text = "Go to the product forum"
+        Me.ProductForumItem.Name = "ProductForumItem"
+        Me.ProductForumItem.Text = "Go to the product forum"
         '
-        'HelpItem
+        'CheckForUpdatesItem
         '
-        Me.HelpItem.BeginGroup = True
-        Me.HelpItem.Name = "HelpItem"
-        Me.HelpItem.Text = "Check for new versions"
+        Me.CheckForUpdatesItem.BeginGroup = True
+        Me.CheckForUpdatesItem.Name = "CheckForUpdatesItem"
+        Me.CheckForUpdatesItem.Text = "Check for new versions"
         '
         'ReportBugItem
         '
         Me.ReportBugItem.Name = "ReportBugItem"
         Me.ReportBugItem.Text = "Report a bug"
         '
-        'AboutItem
+        'SavedSchemesItem
         '
-        Me.AboutItem.AutoExpandOnClick = True
-        Me.AboutItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.AboutItem.Image = CType(resources.GetObject("AboutItem.Image"), System.Drawing.Image)
-        Me.AboutItem.ImageFixedSize = New System.Drawing.Size(24, 24)
-        Me.AboutItem.Name = "AboutItem"
-        Me.AboutItem.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.ExitItem, Me.StartCopyItem})
-        Me.AboutItem.Text = ""
+        Me.SavedSchemesItem.AutoExpandOnClick = True
+        Me.SavedSchemesItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.SavedSchemesItem.Image = CType(resources.GetObject("AboutItem.Image"), System.Drawing.Image)
+        Me.SavedSchemesItem.ImageFixedSize = New System.Drawing.Size(24, 24)
+        Me.SavedSchemesItem.Name = "SavedSchemesItem"
+        Me.SavedSchemesItem.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.SchemePlaceholderItem, Me.SavedSchemesWindowItem})
+        Me.SavedSchemesItem.Text = ""
         '
-        'ExitItem
+        'SchemePlaceholderItem
         '
-        Me.ExitItem.Name = "ExitItem"
-        Me.ExitItem.Text = ""
+        Me.SchemePlaceholderItem.Name = "SchemePlaceholderItem"
+        Me.SchemePlaceholderItem.Text = ""
         '
-        'StartCopyItem
+        'SavedSchemesWindowItem
         '
-        Me.StartCopyItem.BeginGroup = True
-        Me.StartCopyItem.Name = "StartCopyItem"
-        Me.StartCopyItem.Text = ""
+        Me.SavedSchemesWindowItem.BeginGroup = True
+        Me.SavedSchemesWindowItem.Name = "SavedSchemesWindowItem"
+        Me.SavedSchemesWindowItem.Text = ""
         '
         'CancelItem
         '
@@ -280,23 +280,23 @@ Partial Class frmMain
         Me.ViewLogItem.Name = "ViewLogItem"
         Me.ViewLogItem.Text = ""
         '
-        'ClearLogItem
+        'DonateItem
         '
-        Me.ClearLogItem.BeginGroup = True
-        Me.ClearLogItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.ClearLogItem.Image = CType(resources.GetObject("btnDonate.Image"), System.Drawing.Image)
-        Me.ClearLogItem.ImageFixedSize = New System.Drawing.Size(24, 24)
-        Me.ClearLogItem.Name = "ClearLogItem"
-        Me.ClearLogItem.Text = "Donate"
+        Me.DonateItem.BeginGroup = True
+        Me.DonateItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.DonateItem.Image = CType(resources.GetObject("btnDonate.Image"), System.Drawing.Image)
+        Me.DonateItem.ImageFixedSize = New System.Drawing.Size(24, 24)
+        Me.DonateItem.Name = "DonateItem"
+        Me.DonateItem.Text = "Donate"
         '
-        'LanguageItem
+        'DeveloperForumItem
         '
-        Me.LanguageItem.BeginGroup = True
-        Me.LanguageItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
-        Me.LanguageItem.Image = CType(resources.GetObject("LanguageItem.Image"), System.Drawing.Image)
-        Me.LanguageItem.ImageFixedSize = New System.Drawing.Size(24, 24)
-        Me.LanguageItem.Name = "LanguageItem"
-        Me.LanguageItem.Text = "Go to the developer forum  "
+        Me.DeveloperForumItem.BeginGroup = True
+        Me.DeveloperForumItem.ButtonStyle = DevComponents.DotNetBar.eButtonStyle.ImageAndText
+        Me.DeveloperForumItem.Image = CType(resources.GetObject("LanguageItem.Image"), System.Drawing.Image)
+        Me.DeveloperForumItem.ImageFixedSize = New System.Drawing.Size(24, 24)
+        Me.DeveloperForumItem.Name = "DeveloperForumItem"
+        Me.DeveloperForumItem.Text = "Go to the developer forum  "
         '
         'ToolBar
         '
@@ -1743,19 +1743,19 @@ Partial Class frmMain
     End Sub
 
     Friend WithEvents MainBar As DevComponents.DotNetBar.Bar
-    Friend WithEvents FileMenuItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents OpenItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents SaveItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents SettingsItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents HelpItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents AboutItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents ExitItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents StartCopyItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents AboutMenuItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents AboutSuperCopyItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents WebsiteItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ProductForumItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CheckForUpdatesItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SavedSchemesItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SchemePlaceholderItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SavedSchemesWindowItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents CancelItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents PauseItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ViewLogItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents ClearLogItem As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents LanguageItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents DonateItem As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents DeveloperForumItem As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ToolBar As DevComponents.DotNetBar.Bar
     Friend WithEvents StatusLabelItem As DevComponents.DotNetBar.LabelItem
     Friend WithEvents BarManager As DevComponents.DotNetBar.DotNetBarManager

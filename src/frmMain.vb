@@ -8,30 +8,30 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        AboutItem.Text = GetString(FN_SAVED_SCHEMES)
-        StartCopyItem.Text = GetString(FN_SAVED_SCHEMES_MENU)
+        SavedSchemesItem.Text = GetString(FN_SAVED_SCHEMES)
+        SavedSchemesWindowItem.Text = GetString(FN_SAVED_SCHEMES_MENU)
         RefreshSchemeListFromRegistry()
     End Sub
 
     ''' <summary>
-    ''' Lists one entry for each saved scheme in the AboutItem drop-down, before StartCopyItem,
-    ''' which stays last.
+    ''' Lists one entry for each saved scheme in the SavedSchemesItem drop-down, before
+    ''' SavedSchemesWindowItem, which stays last.
     ''' </summary>
     Friend Sub RefreshSchemeListFromRegistry()
-        AboutItem.SubItems.Clear()
+        SavedSchemesItem.SubItems.Clear()
         For Each schemeName As String In ReadRegScheme()
             Dim schemeItem As New DevComponents.DotNetBar.ButtonItem With {.Text = schemeName, .Tag = schemeName}
             AddHandler schemeItem.Click, AddressOf SchemeItem_Click
-            AboutItem.SubItems.Add(schemeItem)
+            SavedSchemesItem.SubItems.Add(schemeItem)
         Next
-        AboutItem.SubItems.Add(StartCopyItem)
+        SavedSchemesItem.SubItems.Add(SavedSchemesWindowItem)
     End Sub
 
     Private Sub SchemeItem_Click(ByVal sender As Object, ByVal e As EventArgs)
         StartSchemesFromNames(New List(Of String) From {CStr(CType(sender, DevComponents.DotNetBar.ButtonItem).Tag)})
     End Sub
 
-    Private Sub StartCopyItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StartCopyItem.Click
+    Private Sub SavedSchemesWindowItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SavedSchemesWindowItem.Click
         Using schemeManager As New frmSchemeManager
             schemeManager.ShowDialog(Me)
         End Using

@@ -50,7 +50,7 @@ Public Class SchemeManagerTests
 
             Assert.Equal({"daily backup"}, ReadRegScheme())
             Assert.Equal({"daily backup"}, manager.atSavedSchemes.Nodes.Select(Function(n) n.Text))
-            Assert.Equal({"daily backup", "Saved Schemes..."}, main.AboutItem.SubItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
+            Assert.Equal({"daily backup", "Saved Schemes..."}, main.SavedSchemesItem.SubItems.Cast(Of ToolStripItem).Select(Function(i) i.Text))
             Assert.False(manager.btnXDelete.Enabled)
         End Using
     End Sub
