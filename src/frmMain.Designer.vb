@@ -64,7 +64,7 @@ Partial Class frmMain
         Me.SourcePathText = New System.Windows.Forms.TextBox
         Me.DestinationPathText = New System.Windows.Forms.TextBox
         Me.MainTabControl = New DevComponents.DotNetBar.TabControl
-        Me.OptionsTabPanel = New DevComponents.DotNetBar.TabControlPanel
+        Me.MoreTabPanel = New DevComponents.DotNetBar.TabControlPanel
         Me.ContentPanel = New System.Windows.Forms.Panel
         Me.DeleteEmptyFilesCheckBox = New System.Windows.Forms.CheckBox
         Me.OverwriteCheckBox = New System.Windows.Forms.CheckBox
@@ -88,8 +88,8 @@ Partial Class frmMain
         Me.SourceBrowseIcon = New System.Windows.Forms.PictureBox
         Me.TargetPathTextBox = New System.Windows.Forms.TextBox
         Me.TargetBrowseIcon = New System.Windows.Forms.PictureBox
-        Me.GeneralTab = New DevComponents.DotNetBar.TabItem(Me.components)
-        Me.GeneralTabPanel = New DevComponents.DotNetBar.TabControlPanel
+        Me.MoreTab = New DevComponents.DotNetBar.TabItem(Me.components)
+        Me.ExclusionCriteriaTabPanel = New DevComponents.DotNetBar.TabControlPanel
         Me.StatusPanel = New System.Windows.Forms.Panel
         Me.FilterGroup = New System.Windows.Forms.GroupBox
         Me.StartDatePicker = New System.Windows.Forms.DateTimePicker
@@ -134,8 +134,8 @@ Partial Class frmMain
         Me.PatternDeleteButton = New System.Windows.Forms.Button
         Me.ExcludeCaseSensitiveCheckBox = New System.Windows.Forms.CheckBox
         Me.RadFilesCheckBox = New System.Windows.Forms.CheckBox
-        Me.OptionsTab = New DevComponents.DotNetBar.TabItem(Me.components)
-        Me.MainTabPanel = New DevComponents.DotNetBar.TabControlPanel
+        Me.ExclusionCriteriaTab = New DevComponents.DotNetBar.TabItem(Me.components)
+        Me.FoldersTabPanel = New DevComponents.DotNetBar.TabControlPanel
         Me.SourcePanel = New System.Windows.Forms.Panel
         Me.SourceGroup = New System.Windows.Forms.GroupBox
         Me.OptionsGroup = New System.Windows.Forms.GroupBox
@@ -151,19 +151,19 @@ Partial Class frmMain
         Me.WarningIconPicture = New System.Windows.Forms.PictureBox
         Me.SourceLabel = New System.Windows.Forms.Label
         Me.DestinationLabel = New System.Windows.Forms.Label
-        Me.OptionsTabItem = New DevComponents.DotNetBar.TabItem(Me.components)
+        Me.FoldersTab = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.BalloonTip1 = New DevComponents.DotNetBar.BalloonTip
         CType(Me.MainBar, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ToolBar, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MainTabControl, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainTabControl.SuspendLayout()
-        Me.OptionsTabPanel.SuspendLayout()
+        Me.MoreTabPanel.SuspendLayout()
         Me.ContentPanel.SuspendLayout()
         Me.OptionsGroup2.SuspendLayout()
         Me.ScheduleGroup.SuspendLayout()
         CType(Me.SourceBrowseIcon, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TargetBrowseIcon, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GeneralTabPanel.SuspendLayout()
+        Me.ExclusionCriteriaTabPanel.SuspendLayout()
         Me.StatusPanel.SuspendLayout()
         Me.FilterGroup.SuspendLayout()
         CType(Me.SizeLimitInput, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -176,7 +176,7 @@ Partial Class frmMain
         CType(Me.IncludeMaxSizeInput, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.IncludeGroup.SuspendLayout()
         Me.PatternGroup.SuspendLayout()
-        Me.MainTabPanel.SuspendLayout()
+        Me.FoldersTabPanel.SuspendLayout()
         Me.SourcePanel.SuspendLayout()
         Me.SourceGroup.SuspendLayout()
         Me.OptionsGroup.SuspendLayout()
@@ -586,9 +586,9 @@ Partial Class frmMain
         'MainTabControl
         '
         Me.MainTabControl.CanReorderTabs = True
-        Me.MainTabControl.Controls.Add(Me.MainTabPanel)
-        Me.MainTabControl.Controls.Add(Me.OptionsTabPanel)
-        Me.MainTabControl.Controls.Add(Me.GeneralTabPanel)
+        Me.MainTabControl.Controls.Add(Me.FoldersTabPanel)
+        Me.MainTabControl.Controls.Add(Me.MoreTabPanel)
+        Me.MainTabControl.Controls.Add(Me.ExclusionCriteriaTabPanel)
         Me.MainTabControl.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MainTabControl.Location = New System.Drawing.Point(0, 33)
         Me.MainTabControl.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -599,29 +599,29 @@ Partial Class frmMain
         Me.MainTabControl.Style = DevComponents.DotNetBar.eTabStripStyle.VS2005Dock
         Me.MainTabControl.TabIndex = 1
         Me.MainTabControl.TabLayoutType = DevComponents.DotNetBar.eTabLayoutType.FixedWithNavigationBox
-        Me.MainTabControl.Tabs.Add(Me.OptionsTabItem)
-        Me.MainTabControl.Tabs.Add(Me.OptionsTab)
-        Me.MainTabControl.Tabs.Add(Me.GeneralTab)
+        Me.MainTabControl.Tabs.Add(Me.FoldersTab)
+        Me.MainTabControl.Tabs.Add(Me.ExclusionCriteriaTab)
+        Me.MainTabControl.Tabs.Add(Me.MoreTab)
         Me.MainTabControl.Text = "MainTabControl"
         '
-        'OptionsTabPanel
+        'MoreTabPanel
         '
-        Me.OptionsTabPanel.Controls.Add(Me.ContentPanel)
-        Me.OptionsTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.OptionsTabPanel.Location = New System.Drawing.Point(0, 28)
-        Me.OptionsTabPanel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.OptionsTabPanel.Name = "OptionsTabPanel"
-        Me.OptionsTabPanel.Padding = New System.Windows.Forms.Padding(1)
-        Me.OptionsTabPanel.Size = New System.Drawing.Size(677, 392)
-        Me.OptionsTabPanel.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(253, Byte), Integer), CType(CType(253, Byte), Integer), CType(CType(254, Byte), Integer))
-        Me.OptionsTabPanel.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(188, Byte), Integer), CType(CType(227, Byte), Integer))
-        Me.OptionsTabPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.OptionsTabPanel.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(199, Byte), Integer))
-        Me.OptionsTabPanel.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
+        Me.MoreTabPanel.Controls.Add(Me.ContentPanel)
+        Me.MoreTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.MoreTabPanel.Location = New System.Drawing.Point(0, 28)
+        Me.MoreTabPanel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.MoreTabPanel.Name = "MoreTabPanel"
+        Me.MoreTabPanel.Padding = New System.Windows.Forms.Padding(1)
+        Me.MoreTabPanel.Size = New System.Drawing.Size(677, 392)
+        Me.MoreTabPanel.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(253, Byte), Integer), CType(CType(253, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.MoreTabPanel.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(188, Byte), Integer), CType(CType(227, Byte), Integer))
+        Me.MoreTabPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.MoreTabPanel.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(199, Byte), Integer))
+        Me.MoreTabPanel.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
                     Or DevComponents.DotNetBar.eBorderSide.Bottom), DevComponents.DotNetBar.eBorderSide)
-        Me.OptionsTabPanel.Style.GradientAngle = 90
-        Me.OptionsTabPanel.TabIndex = 2
-        Me.OptionsTabPanel.TabItem = Me.GeneralTab
+        Me.MoreTabPanel.Style.GradientAngle = 90
+        Me.MoreTabPanel.TabIndex = 2
+        Me.MoreTabPanel.TabItem = Me.MoreTab
         '
         'ContentPanel
         '
@@ -893,29 +893,29 @@ Partial Class frmMain
         Me.TargetBrowseIcon.TabIndex = 5
         Me.TargetBrowseIcon.TabStop = False
         '
-        'GeneralTab
+        'MoreTab
         '
-        Me.GeneralTab.AttachedControl = Me.OptionsTabPanel
-        Me.GeneralTab.Name = "GeneralTab"
-        Me.GeneralTab.Text = "More"
+        Me.MoreTab.AttachedControl = Me.MoreTabPanel
+        Me.MoreTab.Name = "MoreTab"
+        Me.MoreTab.Text = "More"
         '
-        'GeneralTabPanel
+        'ExclusionCriteriaTabPanel
         '
-        Me.GeneralTabPanel.Controls.Add(Me.StatusPanel)
-        Me.GeneralTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.GeneralTabPanel.Location = New System.Drawing.Point(0, 28)
-        Me.GeneralTabPanel.Name = "GeneralTabPanel"
-        Me.GeneralTabPanel.Padding = New System.Windows.Forms.Padding(1)
-        Me.GeneralTabPanel.Size = New System.Drawing.Size(677, 392)
-        Me.GeneralTabPanel.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(253, Byte), Integer), CType(CType(253, Byte), Integer), CType(CType(254, Byte), Integer))
-        Me.GeneralTabPanel.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(188, Byte), Integer), CType(CType(227, Byte), Integer))
-        Me.GeneralTabPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.GeneralTabPanel.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(199, Byte), Integer))
-        Me.GeneralTabPanel.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
+        Me.ExclusionCriteriaTabPanel.Controls.Add(Me.StatusPanel)
+        Me.ExclusionCriteriaTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ExclusionCriteriaTabPanel.Location = New System.Drawing.Point(0, 28)
+        Me.ExclusionCriteriaTabPanel.Name = "ExclusionCriteriaTabPanel"
+        Me.ExclusionCriteriaTabPanel.Padding = New System.Windows.Forms.Padding(1)
+        Me.ExclusionCriteriaTabPanel.Size = New System.Drawing.Size(677, 392)
+        Me.ExclusionCriteriaTabPanel.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(253, Byte), Integer), CType(CType(253, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.ExclusionCriteriaTabPanel.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(188, Byte), Integer), CType(CType(227, Byte), Integer))
+        Me.ExclusionCriteriaTabPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.ExclusionCriteriaTabPanel.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(199, Byte), Integer))
+        Me.ExclusionCriteriaTabPanel.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
                     Or DevComponents.DotNetBar.eBorderSide.Bottom), DevComponents.DotNetBar.eBorderSide)
-        Me.GeneralTabPanel.Style.GradientAngle = 90
-        Me.GeneralTabPanel.TabIndex = 3
-        Me.GeneralTabPanel.TabItem = Me.OptionsTab
+        Me.ExclusionCriteriaTabPanel.Style.GradientAngle = 90
+        Me.ExclusionCriteriaTabPanel.TabIndex = 3
+        Me.ExclusionCriteriaTabPanel.TabItem = Me.ExclusionCriteriaTab
         '
         'StatusPanel
         '
@@ -1445,30 +1445,30 @@ Partial Class frmMain
         Me.RadFilesCheckBox.Text = "(R) files any (A) files any (D) files"
         Me.RadFilesCheckBox.UseVisualStyleBackColor = False
         '
-        'OptionsTab
+        'ExclusionCriteriaTab
         '
-        Me.OptionsTab.AttachedControl = Me.GeneralTabPanel
-        Me.OptionsTab.Name = "OptionsTab"
-        Me.OptionsTab.Text = "Exclusion criteria"
+        Me.ExclusionCriteriaTab.AttachedControl = Me.ExclusionCriteriaTabPanel
+        Me.ExclusionCriteriaTab.Name = "ExclusionCriteriaTab"
+        Me.ExclusionCriteriaTab.Text = "Exclusion criteria"
         '
-        'MainTabPanel
+        'FoldersTabPanel
         '
-        Me.MainTabPanel.Controls.Add(Me.SourcePanel)
-        Me.MainTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MainTabPanel.Location = New System.Drawing.Point(0, 28)
-        Me.MainTabPanel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.MainTabPanel.Name = "MainTabPanel"
-        Me.MainTabPanel.Padding = New System.Windows.Forms.Padding(1)
-        Me.MainTabPanel.Size = New System.Drawing.Size(677, 392)
-        Me.MainTabPanel.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(253, Byte), Integer), CType(CType(253, Byte), Integer), CType(CType(254, Byte), Integer))
-        Me.MainTabPanel.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(188, Byte), Integer), CType(CType(227, Byte), Integer))
-        Me.MainTabPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
-        Me.MainTabPanel.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(199, Byte), Integer))
-        Me.MainTabPanel.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
+        Me.FoldersTabPanel.Controls.Add(Me.SourcePanel)
+        Me.FoldersTabPanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.FoldersTabPanel.Location = New System.Drawing.Point(0, 28)
+        Me.FoldersTabPanel.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.FoldersTabPanel.Name = "FoldersTabPanel"
+        Me.FoldersTabPanel.Padding = New System.Windows.Forms.Padding(1)
+        Me.FoldersTabPanel.Size = New System.Drawing.Size(677, 392)
+        Me.FoldersTabPanel.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(253, Byte), Integer), CType(CType(253, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.FoldersTabPanel.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(188, Byte), Integer), CType(CType(227, Byte), Integer))
+        Me.FoldersTabPanel.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.FoldersTabPanel.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(165, Byte), Integer), CType(CType(199, Byte), Integer))
+        Me.FoldersTabPanel.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
                     Or DevComponents.DotNetBar.eBorderSide.Bottom), DevComponents.DotNetBar.eBorderSide)
-        Me.MainTabPanel.Style.GradientAngle = 90
-        Me.MainTabPanel.TabIndex = 1
-        Me.MainTabPanel.TabItem = Me.OptionsTabItem
+        Me.FoldersTabPanel.Style.GradientAngle = 90
+        Me.FoldersTabPanel.TabIndex = 1
+        Me.FoldersTabPanel.TabItem = Me.FoldersTab
         '
         'SourcePanel
         '
@@ -1666,11 +1666,11 @@ Partial Class frmMain
         Me.DestinationLabel.Text = "Source folder:"
         Me.DestinationLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'OptionsTabItem
+        'FoldersTab
         '
-        Me.OptionsTabItem.AttachedControl = Me.MainTabPanel
-        Me.OptionsTabItem.Name = "OptionsTabItem"
-        Me.OptionsTabItem.Text = "Folders"
+        Me.FoldersTab.AttachedControl = Me.FoldersTabPanel
+        Me.FoldersTab.Name = "FoldersTab"
+        Me.FoldersTab.Text = "Folders"
         '
         'frmMain
         '
@@ -1698,7 +1698,7 @@ Partial Class frmMain
         CType(Me.ToolBar, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MainTabControl, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainTabControl.ResumeLayout(False)
-        Me.OptionsTabPanel.ResumeLayout(False)
+        Me.MoreTabPanel.ResumeLayout(False)
         Me.ContentPanel.ResumeLayout(False)
         Me.ContentPanel.PerformLayout()
         Me.OptionsGroup2.ResumeLayout(False)
@@ -1707,7 +1707,7 @@ Partial Class frmMain
         Me.ScheduleGroup.PerformLayout()
         CType(Me.SourceBrowseIcon, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TargetBrowseIcon, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GeneralTabPanel.ResumeLayout(False)
+        Me.ExclusionCriteriaTabPanel.ResumeLayout(False)
         Me.StatusPanel.ResumeLayout(False)
         Me.StatusPanel.PerformLayout()
         Me.FilterGroup.ResumeLayout(False)
@@ -1723,8 +1723,8 @@ Partial Class frmMain
         CType(Me.IncludeMaxSizeInput, System.ComponentModel.ISupportInitialize).EndInit()
         Me.IncludeGroup.ResumeLayout(False)
         Me.PatternGroup.ResumeLayout(False)
-        Me.MainTabPanel.ResumeLayout(False)
-        Me.MainTabPanel.PerformLayout()
+        Me.FoldersTabPanel.ResumeLayout(False)
+        Me.FoldersTabPanel.PerformLayout()
         Me.SourcePanel.ResumeLayout(False)
         Me.SourceGroup.ResumeLayout(False)
         Me.SourceGroup.PerformLayout()
@@ -1769,7 +1769,7 @@ Partial Class frmMain
     Friend WithEvents FooterDockSite As DevComponents.DotNetBar.DockSite
     Friend WithEvents HeaderDockSite As DevComponents.DotNetBar.DockSite
     Friend WithEvents MainTabControl As DevComponents.DotNetBar.TabControl
-    Friend WithEvents MainTabPanel As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents FoldersTabPanel As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents SourcePanel As System.Windows.Forms.Panel
     Friend WithEvents SourceGroup As System.Windows.Forms.GroupBox
     Friend WithEvents IncludeSubfoldersCheck As System.Windows.Forms.CheckBox
@@ -1795,8 +1795,8 @@ Partial Class frmMain
     Friend WithEvents SourcePathText As System.Windows.Forms.TextBox
     Friend WithEvents DestinationLabel As System.Windows.Forms.Label
     Friend WithEvents DestinationPathText As System.Windows.Forms.TextBox
-    Friend WithEvents OptionsTabItem As DevComponents.DotNetBar.TabItem
-    Friend WithEvents OptionsTabPanel As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents FoldersTab As DevComponents.DotNetBar.TabItem
+    Friend WithEvents MoreTabPanel As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents ContentPanel As System.Windows.Forms.Panel
     Friend WithEvents IncludeSubfoldersCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents OverwriteCheckBox As System.Windows.Forms.CheckBox
@@ -1820,10 +1820,10 @@ Partial Class frmMain
     Friend WithEvents SourceBrowseIcon As System.Windows.Forms.PictureBox
     Friend WithEvents TargetPathTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TargetBrowseIcon As System.Windows.Forms.PictureBox
-    Friend WithEvents GeneralTab As DevComponents.DotNetBar.TabItem
-    Friend WithEvents GeneralTabPanel As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents MoreTab As DevComponents.DotNetBar.TabItem
+    Friend WithEvents ExclusionCriteriaTabPanel As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents StatusPanel As System.Windows.Forms.Panel
-    Friend WithEvents OptionsTab As DevComponents.DotNetBar.TabItem
+    Friend WithEvents ExclusionCriteriaTab As DevComponents.DotNetBar.TabItem
     Friend WithEvents FilterGroup As System.Windows.Forms.GroupBox
     Friend WithEvents StartDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents EndDatePicker As System.Windows.Forms.DateTimePicker
