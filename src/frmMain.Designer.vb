@@ -61,8 +61,8 @@ Partial Class frmMain
         Me.OnceRadio = New System.Windows.Forms.RadioButton
         Me.ManualRadio = New System.Windows.Forms.RadioButton
         Me.LogEnabledCheck = New System.Windows.Forms.CheckBox
-        Me.SourcePathText = New System.Windows.Forms.TextBox
         Me.DestinationPathText = New System.Windows.Forms.TextBox
+        Me.SourcePathText = New System.Windows.Forms.TextBox
         Me.MainTabControl = New DevComponents.DotNetBar.TabControl
         Me.MoreTabPanel = New DevComponents.DotNetBar.TabControlPanel
         Me.ContentPanel = New System.Windows.Forms.Panel
@@ -149,8 +149,8 @@ Partial Class frmMain
         Me.LogGroup = New System.Windows.Forms.GroupBox
         Me.StatusIconPicture = New System.Windows.Forms.PictureBox
         Me.WarningIconPicture = New System.Windows.Forms.PictureBox
-        Me.SourceLabel = New System.Windows.Forms.Label
         Me.DestinationLabel = New System.Windows.Forms.Label
+        Me.SourceLabel = New System.Windows.Forms.Label
         Me.FoldersTab = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.BalloonTip1 = New DevComponents.DotNetBar.BalloonTip
         CType(Me.MainBar, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -560,28 +560,28 @@ Partial Class frmMain
         Me.LogEnabledCheck.Text = "Always copy newer files"
         Me.LogEnabledCheck.UseVisualStyleBackColor = True
         '
-        'SourcePathText
-        '
-        Me.BalloonTip1.SetBalloonCaption(Me.SourcePathText, Nothing)
-        Me.BalloonTip1.SetBalloonText(Me.SourcePathText, "")
-        Me.SourcePathText.Location = New System.Drawing.Point(154, 46)
-        Me.SourcePathText.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.SourcePathText.Name = "SourcePathText"
-        Me.SourcePathText.Size = New System.Drawing.Size(445, 24)
-        Me.SourcePathText.TabIndex = 3
-        Me.SourcePathText.Tag = "SourcepathListbox"
-        '
         'DestinationPathText
         '
         Me.BalloonTip1.SetBalloonCaption(Me.DestinationPathText, Nothing)
-        Me.BalloonTip1.SetBalloonText(Me.DestinationPathText, "You can insert paths as multipath separated by "";"", e.g., C:\folder1\;C:\folder2\;" & _
-                        "D:\foldre3\, etc.")
-        Me.DestinationPathText.Location = New System.Drawing.Point(154, 15)
+        Me.BalloonTip1.SetBalloonText(Me.DestinationPathText, "")
+        Me.DestinationPathText.Location = New System.Drawing.Point(154, 46)
         Me.DestinationPathText.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.DestinationPathText.Name = "DestinationPathText"
         Me.DestinationPathText.Size = New System.Drawing.Size(445, 24)
-        Me.DestinationPathText.TabIndex = 1
-        Me.DestinationPathText.Tag = "DestinationPathListbox"
+        Me.DestinationPathText.TabIndex = 3
+        Me.DestinationPathText.Tag = "SourcepathListbox"
+        '
+        'SourcePathText
+        '
+        Me.BalloonTip1.SetBalloonCaption(Me.SourcePathText, Nothing)
+        Me.BalloonTip1.SetBalloonText(Me.SourcePathText, "You can insert paths as multipath separated by "";"", e.g., C:\folder1\;C:\folder2\;" & _
+                        "D:\foldre3\, etc.")
+        Me.SourcePathText.Location = New System.Drawing.Point(154, 15)
+        Me.SourcePathText.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.SourcePathText.Name = "SourcePathText"
+        Me.SourcePathText.Size = New System.Drawing.Size(445, 24)
+        Me.SourcePathText.TabIndex = 1
+        Me.SourcePathText.Tag = "DestinationPathListbox"
         '
         'MainTabControl
         '
@@ -1608,10 +1608,10 @@ Partial Class frmMain
         '
         Me.LogGroup.Controls.Add(Me.StatusIconPicture)
         Me.LogGroup.Controls.Add(Me.WarningIconPicture)
-        Me.LogGroup.Controls.Add(Me.SourceLabel)
-        Me.LogGroup.Controls.Add(Me.SourcePathText)
         Me.LogGroup.Controls.Add(Me.DestinationLabel)
         Me.LogGroup.Controls.Add(Me.DestinationPathText)
+        Me.LogGroup.Controls.Add(Me.SourceLabel)
+        Me.LogGroup.Controls.Add(Me.SourcePathText)
         Me.LogGroup.Location = New System.Drawing.Point(11, 7)
         Me.LogGroup.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.LogGroup.Name = "LogGroup"
@@ -1646,25 +1646,25 @@ Partial Class frmMain
         Me.WarningIconPicture.TabIndex = 4
         Me.WarningIconPicture.TabStop = False
         '
-        'SourceLabel
-        '
-        Me.SourceLabel.AutoSize = True
-        Me.SourceLabel.Location = New System.Drawing.Point(16, 48)
-        Me.SourceLabel.Name = "SourceLabel"
-        Me.SourceLabel.Size = New System.Drawing.Size(130, 17)
-        Me.SourceLabel.TabIndex = 2
-        Me.SourceLabel.Text = "Destination folder:"
-        Me.SourceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        '
         'DestinationLabel
         '
         Me.DestinationLabel.AutoSize = True
-        Me.DestinationLabel.Location = New System.Drawing.Point(41, 18)
+        Me.DestinationLabel.Location = New System.Drawing.Point(16, 48)
         Me.DestinationLabel.Name = "DestinationLabel"
-        Me.DestinationLabel.Size = New System.Drawing.Size(105, 17)
-        Me.DestinationLabel.TabIndex = 0
-        Me.DestinationLabel.Text = "Source folder:"
+        Me.DestinationLabel.Size = New System.Drawing.Size(130, 17)
+        Me.DestinationLabel.TabIndex = 2
+        Me.DestinationLabel.Text = "Destination folder:"
         Me.DestinationLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'SourceLabel
+        '
+        Me.SourceLabel.AutoSize = True
+        Me.SourceLabel.Location = New System.Drawing.Point(41, 18)
+        Me.SourceLabel.Name = "SourceLabel"
+        Me.SourceLabel.Size = New System.Drawing.Size(105, 17)
+        Me.SourceLabel.TabIndex = 0
+        Me.SourceLabel.Text = "Source folder:"
+        Me.SourceLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'FoldersTab
         '
@@ -1791,10 +1791,10 @@ Partial Class frmMain
     Friend WithEvents LogGroup As System.Windows.Forms.GroupBox
     Friend WithEvents StatusIconPicture As System.Windows.Forms.PictureBox
     Friend WithEvents WarningIconPicture As System.Windows.Forms.PictureBox
-    Friend WithEvents SourceLabel As System.Windows.Forms.Label
-    Friend WithEvents SourcePathText As System.Windows.Forms.TextBox
     Friend WithEvents DestinationLabel As System.Windows.Forms.Label
     Friend WithEvents DestinationPathText As System.Windows.Forms.TextBox
+    Friend WithEvents SourceLabel As System.Windows.Forms.Label
+    Friend WithEvents SourcePathText As System.Windows.Forms.TextBox
     Friend WithEvents FoldersTab As DevComponents.DotNetBar.TabItem
     Friend WithEvents MoreTabPanel As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents ContentPanel As System.Windows.Forms.Panel
